@@ -59,7 +59,7 @@ Partial Class frmMoveDirErr
         Me.btn_Exit_errFrm.Location = New System.Drawing.Point(359, 175)
         Me.btn_Exit_errFrm.Name = "btn_Exit_errFrm"
         Me.btn_Exit_errFrm.Size = New System.Drawing.Size(198, 30)
-        Me.btn_Exit_errFrm.TabIndex = 15
+        Me.btn_Exit_errFrm.TabIndex = 16
         Me.btn_Exit_errFrm.Text = "PRZERWIJ INSTALACJĘ"
         Me.btn_Exit_errFrm.UseVisualStyleBackColor = False
         '
@@ -70,7 +70,7 @@ Partial Class frmMoveDirErr
         Me.btn_PONOW_errFrm.Location = New System.Drawing.Point(234, 175)
         Me.btn_PONOW_errFrm.Name = "btn_PONOW_errFrm"
         Me.btn_PONOW_errFrm.Size = New System.Drawing.Size(100, 30)
-        Me.btn_PONOW_errFrm.TabIndex = 16
+        Me.btn_PONOW_errFrm.TabIndex = 15
         Me.btn_PONOW_errFrm.Text = "PONÓW"
         Me.btn_PONOW_errFrm.UseVisualStyleBackColor = False
         '

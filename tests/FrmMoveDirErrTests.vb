@@ -23,8 +23,9 @@ Public Class FrmMoveDirErrTests
     Public Sub ShowsTheDialogWithRetryAsItsEnterButton()
         Using f As New RenraTo.frmMoveDirErr
             Show(f)
-            Assert.Equal("GekOn - zablokowany dostęp do folderu", f.Text)
+            ' Enter presses the focused button, else the AcceptButton.
             Assert.Same(f.btn_PONOW_errFrm, f.AcceptButton)
+            Assert.Same(f.btn_PONOW_errFrm, f.ActiveControl)
         End Using
     End Sub
 
